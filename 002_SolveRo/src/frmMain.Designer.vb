@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents tvMain As System.Windows.Forms.TreeView
+    Friend WithEvents lvComputer As System.Windows.Forms.ListView
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegestraionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents niSystemTry As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents CMenuWorkstation As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ShowReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogOffWorksatationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TurnOffWorksatationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageGroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewGroupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupComputerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageGroupSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrSendReport_Alert As System.Windows.Forms.Timer
+    Friend WithEvents tmrMain As System.Windows.Forms.Timer
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents AddWorkstationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddGroupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents GroupWorkstationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupConfigureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonEmailAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSystemClean As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IP_SERVER As AxMSWinsockLib.AxWinsock
+    Friend WithEvents pbGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents pbRed As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControlServerSettings As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+End Class

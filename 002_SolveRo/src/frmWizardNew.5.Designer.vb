@@ -1,0 +1,57 @@
+Partial Class frmWizardNew
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdNext As System.Windows.Forms.Button
+    Friend WithEvents cmdBack As System.Windows.Forms.Button
+    Friend WithEvents gbIMBrowser As System.Windows.Forms.GroupBox
+    Friend WithEvents chkIE As System.Windows.Forms.CheckBox
+    Friend WithEvents chkOpera As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNetscape As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFieFox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents fbdFileChooser As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents gbTimeManagement As System.Windows.Forms.GroupBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents dtShutDownTimeTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtShutDownTimeFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents gbTimeManagementChield As System.Windows.Forms.GroupBox
+    Friend WithEvents msTimeGrid As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents nudMaxAllowDAY1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowDAY2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents nudTimeReminder As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowMonth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMaxAllowWEEK As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gbPrivacyWatchWeb As System.Windows.Forms.GroupBox
+    Friend WithEvents chkMonitorWord As System.Windows.Forms.CheckBox
+    Friend WithEvents lblWatchWeb As System.Windows.Forms.Label
+    Friend WithEvents lvWatchWebsiteList As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cmdRemoveBlockWord As System.Windows.Forms.Button
+    Friend WithEvents cmdWatchWebsite As System.Windows.Forms.Button
+    Friend WithEvents cmdAddBlockWord As System.Windows.Forms.Button
+    Friend WithEvents lvBlockWordList As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblPrivacy As System.Windows.Forms.Label
+    Friend WithEvents chkTakeWordScreenshotWord As System.Windows.Forms.CheckBox
+    Friend WithEvents llblPrivacyManager As System.Windows.Forms.LinkLabel
+    Friend WithEvents gbBlockSettings As System.Windows.Forms.GroupBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents gbWebsiteList As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lvBlockWebsite As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cmdRemoveBlockWebsite As System.Windows.Forms.Button
+    Friend WithEvents cmdWebBlock As System.Windows.Forms.Button
+    Friend WithEvents cmdWebAllow As System.Windows.Forms.Button
+    Friend WithEvents lvAllowWebsite As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+End Class

@@ -1,0 +1,247 @@
+Option Strict Off
+Option Explicit On
+Partial Module modDataCollection
+	''' <summary>
+	''' Shows the shared entry dialog modally and returns what the operator typed. If the box still
+	''' holds the "Enter Data Here" placeholder, the result is "", so callers treat an untouched box
+	''' like an empty one.
+	''' </summary>
+	Public Function AddDataFormData(ByVal FormCption As Object, ByVal lblHeader As Object, ByVal lblNote As Object) As String
+		On Error Resume Next
+		frmMasterEntery.lblHeader.Text = lblHeader
+		frmMasterEntery.lblNote.Text = lblNote
+		frmMasterEntery.Text = FormCption
+		frmMasterEntery.ShowDialog()
+		If frmMasterEntery.TextBox1.Text <> "Enter Data Here" Then
+			AddDataFormData = frmMasterEntery.TextBox1.Text
+		Else
+			AddDataFormData = ""
+		End If
+		' Errors do not stop the routine. A raised error leaves Err set, and it is logged here
+		' once.
+		If Err.Number <> 0 Then AddErrorLog(Err, "AddDataFormData:modDataCollection")
+	End Function
+	''' <summary>
+	''' Loads the allowed sites for profile CGID into the wizard list and into UALLOW_SITE_URL.
+	''' </summary>
+	Public Sub Fill_WebAllowList(ByVal CGID As Integer)
+		On Error Resume Next
+		Dim rsWebAllowList As ADODB.Recordset
+		rsWebAllowList = New ADODB.Recordset
+		Dim RI As Integer
+		UALLOW_SITE_URL = "" 'Clear Previous Name List
+		' The list must be cleared before the loop so that item RI is the row just added and gets
+		' that row's Tag.
+		frmWizard.lvAllowWebsite.Items.Clear()
+		' A client-side cursor makes RecordCount the real row count, which the loop bound relies
+		' on.
+		rsWebAllowList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsWebAllowList.Open("Select * from tblUAllow_URL where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsWebAllowList.RecordCount > 0 Then
+			For RI = 0 To rsWebAllowList.RecordCount - 1
+				' Each entry is bracketed and followed by ";". For example, rows x.com and y.com
+				' give "[x.com];[y.com];". An empty profile leaves the string "".
+				If UALLOW_SITE_URL = "" Then
+					UALLOW_SITE_URL = "[" & rsWebAllowList.Fields("U_Allowed_URL").Value.ToString & "];"
+				Else
+					UALLOW_SITE_URL = UALLOW_SITE_URL & "[" & rsWebAllowList.Fields("U_Allowed_URL").Value.ToString & "];"
+				End If
+				' Only the display is uppercased; the filter string keeps the stored case.
+				frmWizard.lvAllowWebsite.Items.Add(UCase(rsWebAllowList.Fields("U_Allowed_URL").Value))
+				frmWizard.lvAllowWebsite.Items.Item(RI).Tag = CInt(rsWebAllowList.Fields("UAID").Value)
+				rsWebAllowList.MoveNext()
+			Next
+		End If
+		rsWebAllowList.Close()
+		rsWebAllowList = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_WebAllowList:modDataCollection")
+	End Sub
+	Public Sub Fill_WebBlockList(ByVal CGID As Integer)
+		On Error Resume Next
+		Dim rsWebBlock As ADODB.Recordset
+		rsWebBlock = New ADODB.Recordset
+		Dim RI As Integer
+		UBLOCK_SITE_URL = ""
+		frmWizard.lvBlockWebsite.Items.Clear()
+		rsWebBlock.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsWebBlock.Open("Select * from tblUBlock_URL where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsWebBlock.RecordCount > 0 Then
+			For RI = 0 To rsWebBlock.RecordCount - 1
+				If UBLOCK_SITE_URL = "" Then
+					UBLOCK_SITE_URL = "[" & rsWebBlock.Fields("U_Blocked_URL").Value.ToString & "];"
+				Else
+					UBLOCK_SITE_URL = UBLOCK_SITE_URL & "[" & rsWebBlock.Fields("U_Blocked_URL").Value.ToString & "];"
+				End If
+				frmWizard.lvBlockWebsite.Items.Add(UCase(rsWebBlock.Fields("U_Blocked_URL").Value.ToString))
+				frmWizard.lvBlockWebsite.Items.Item(RI).Tag = CInt(rsWebBlock.Fields("UBID").Value)
+				rsWebBlock.MoveNext()
+			Next
+		End If
+		rsWebBlock.Close()
+		rsWebBlock = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_WebBlockList:modDataCollection")
+	End Sub
+	Public Sub Fill_PopupList(ByVal CGID As Integer)
+		On Error Resume Next
+		Dim rsPopup As ADODB.Recordset
+		rsPopup = New ADODB.Recordset
+		Dim RI As Integer
+		POPUP_SITE_URL = "" 'Clear Previous Name List
+		frmWizard.lvAddPopupSiteList.Items.Clear()
+		rsPopup.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsPopup.Open("Select * from tblUBlock_Popup where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsPopup.RecordCount > 0 Then
+			For RI = 0 To rsPopup.RecordCount - 1
+				If POPUP_SITE_URL = "" Then
+					POPUP_SITE_URL = "[" & rsPopup.Fields("POPURL").Value.ToString & "];"
+				Else
+					POPUP_SITE_URL = POPUP_SITE_URL & "[" & rsPopup.Fields("POPURL").Value.ToString & "];"
+				End If
+				frmWizard.lvAddPopupSiteList.Items.Add(UCase(rsPopup.Fields("POPURL").Value))
+				frmWizard.lvAddPopupSiteList.Items.Item(RI).Tag = rsPopup.Fields("POPID").Value
+				rsPopup.MoveNext()
+			Next
+		End If
+		rsPopup.Close()
+		rsPopup = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_PopupList:modDataCollection")
+	End Sub
+	''' <summary>
+	''' The media player list is global, not per profile. The filter string holds executable names,
+	''' while the list shows player names.
+	''' </summary>
+	Public Sub Fill_MediaList()
+		On Error Resume Next
+		Dim rsMediaList As ADODB.Recordset
+		rsMediaList = New ADODB.Recordset
+		Dim RI As Integer
+		PLAYER_PROGRAM = "" 'Clear Previous Name List
+		frmWizard.lvMediaPlayerList.Items.Clear()
+		rsMediaList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsMediaList.Open("Select * from tblMPlayer_Exe", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsMediaList.RecordCount > 0 Then
+			For RI = 0 To rsMediaList.RecordCount - 1
+				' Unlike the site lists, entries carry a leading ";". For example, a.exe and b.exe
+				' give ";[a.exe];[b.exe]".
+				PLAYER_PROGRAM = PLAYER_PROGRAM & ";[" & rsMediaList.Fields("Player_exe_Name").Value & "]"
+				frmWizard.lvMediaPlayerList.Items.Add(UCase(rsMediaList.Fields("Player_Name").Value))
+				frmWizard.lvMediaPlayerList.Items.Item(RI).Tag = rsMediaList.Fields("PPID").Value
+				rsMediaList.MoveNext()
+			Next
+		End If
+		rsMediaList.Close()
+		rsMediaList = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_MediaList:modDataCollection")
+	End Sub
+	''' <summary>
+	''' The filter keywords are global. SYS_KEYWORD always gets the full words, even when the
+	''' display is masked.
+	''' </summary>
+	Public Sub Fill_FilterKeyword()
+		On Error Resume Next
+		Dim rsBlockList As ADODB.Recordset
+		rsBlockList = New ADODB.Recordset
+		Dim RI As Integer
+		Dim KW As String
+		SYS_KEYWORD = "" 'Clear Previous Name List
+		frmWizard.lvFilterKeywordList.Items.Clear()
+		rsBlockList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsBlockList.Open("Select * from tblMBlock_Keyword", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsBlockList.RecordCount > 0 Then
+			For RI = 0 To rsBlockList.RecordCount - 1
+				SYS_KEYWORD = SYS_KEYWORD & ";[" & rsBlockList.Fields("B_KEYWORD").Value & "]"
+				If frmWizard.chkMaskKeywords.Checked = True Then
+					' Masking keeps the first letter and stars the rest. For example, "hello"
+					' shows as "H****".
+					KW = Left(rsBlockList.Fields("B_KEYWORD").Value, 1) & Space(Len(rsBlockList.Fields("B_KEYWORD").Value) - 1)
+					KW = Replace(KW, " ", "*")
+					frmWizard.lvFilterKeywordList.Items.Add(KW.ToUpper)
+				Else
+					frmWizard.lvFilterKeywordList.Items.Add(UCase(rsBlockList.Fields("B_KEYWORD").Value))
+				End If
+				frmWizard.lvFilterKeywordList.Items.Item(RI).Tag = rsBlockList.Fields("BKID").Value
+				rsBlockList.MoveNext()
+			Next
+		End If
+		' This runs even with no rows, so the label then reads "0 Entries".
+		frmWizard.lblKeywordsCount.Text = rsBlockList.RecordCount & " Entries"
+		rsBlockList.Close()
+		rsBlockList = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_FilterKeyword:modDataCollection")
+	End Sub
+	''' <summary>
+	''' Blocked words for profile CGID use the leading-";" format. For example, "x" and "y" give
+	''' ";[x];[y]".
+	''' </summary>
+	Public Sub Fill_BlockWord(ByVal CGID As Integer)
+		On Error Resume Next
+		Dim rsBlockWord As ADODB.Recordset
+		rsBlockWord = New ADODB.Recordset
+		Dim RI As Integer
+		BLOCK_KEYWORD = ""
+		frmWizard.lvBlockWordList.Items.Clear()
+		rsBlockWord.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsBlockWord.Open("Select * from tblUBlock_Words where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsBlockWord.RecordCount > 0 Then
+			For RI = 0 To rsBlockWord.RecordCount - 1
+				BLOCK_KEYWORD = BLOCK_KEYWORD & ";[" & rsBlockWord.Fields("BWORD").Value & "]"
+				frmWizard.lvBlockWordList.Items.Add(UCase(rsBlockWord.Fields("BWORD").Value))
+				frmWizard.lvBlockWordList.Items.Item(RI).Tag = rsBlockWord.Fields("BWID").Value
+				rsBlockWord.MoveNext()
+			Next
+		End If
+		rsBlockWord.Close()
+		rsBlockWord = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_BlockWord:modDataCollection")
+	End Sub
+	''' <summary>
+	''' Watched sites for profile CGID also use the leading-";" form, not the "[url];" form of the
+	''' allow and block lists.
+	''' </summary>
+	Public Sub Fill_WatchWebSite(ByVal CGID As Integer)
+		On Error Resume Next
+		Dim rsWatch As ADODB.Recordset
+		rsWatch = New ADODB.Recordset
+		Dim RI As Integer
+		WATCH_WEBSITE = ""
+		frmWizard.lvWatchWebsiteList.Items.Clear()
+		rsWatch.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsWatch.Open("Select * from tblUWatch_Web where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsWatch.RecordCount > 0 Then
+			For RI = 0 To rsWatch.RecordCount - 1
+				WATCH_WEBSITE = WATCH_WEBSITE & ";[" & rsWatch.Fields("Watch_URL").Value & "]"
+				frmWizard.lvWatchWebsiteList.Items.Add(UCase(rsWatch.Fields("Watch_URL").Value))
+				frmWizard.lvWatchWebsiteList.Items.Item(RI).Tag = rsWatch.Fields("WWID").Value
+				rsWatch.MoveNext()
+			Next
+		End If
+		rsWatch.Close()
+		rsWatch = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_WatchWebSite:modDataCollection")
+	End Sub
+	''' <summary>
+	''' The game list is global. GAME_PROGRAM holds executable names, while the list shows game
+	''' names, with GAID as each item's Tag.
+	''' </summary>
+	Public Sub Fill_Game()
+		On Error Resume Next
+		Dim rsGameList As ADODB.Recordset
+		rsGameList = New ADODB.Recordset
+		Dim RI As Integer
+		GAME_PROGRAM = "" 'Clear Previous Name List
+		frmWizard.lvGameList.Items.Clear()
+		rsGameList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsGameList.Open("Select * from tblMGame_Exe", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsGameList.RecordCount > 0 Then
+			For RI = 0 To rsGameList.RecordCount - 1
+				GAME_PROGRAM = GAME_PROGRAM & ";[" & rsGameList.Fields("Game_Exe_Name").Value & "]"
+				frmWizard.lvGameList.Items.Add(UCase(rsGameList.Fields("Game_Name").Value))
+				frmWizard.lvGameList.Items.Item(RI).Tag = CInt(rsGameList.Fields("GAID").Value)
+				rsGameList.MoveNext()
+			Next
+		End If
+		rsGameList.Close()
+		rsGameList = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_Game:modDataCollection")
+	End Sub
+End Module
