@@ -1,4 +1,12 @@
 Partial Class frmWizard
     Inherits System.Windows.Forms.Form
 
+    Private Sub InitializeComponentPart2()
+    End Sub
+
+    Private Sub InitializeComponentPart3()
+    End Sub
+
+    Private Sub InitializeComponentPart5()
+    End Sub
 End Class

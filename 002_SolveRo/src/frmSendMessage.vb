@@ -1,0 +1,3 @@
+Public Class frmSendMessage
+    Inherits System.Windows.Forms.Form
+End Class

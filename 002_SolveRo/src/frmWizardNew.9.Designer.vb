@@ -1,0 +1,4 @@
+Partial Class frmWizardNew
+    Private Sub InitializeComponentPart3()
+    End Sub
+End Class

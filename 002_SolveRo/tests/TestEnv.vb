@@ -1,0 +1,29 @@
+' The tests share the program's globals and its forms, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Points the program at a fresh folder and a fresh database, as a first start does.</summary>
+Module TestEnv
+    Function UseFreshDatabase() As String
+        APP_PATH = IO.Path.Combine(IO.Path.GetTempPath(), "solvero-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(APP_PATH)
+        RSSqlConn.Close()
+        RSSqlConn.Open("Data Source=" & IO.Path.Combine(APP_PATH, "test.db"))
+        CREATE_DATABASE()
+        Return APP_PATH
+    End Function
+
+    ''' <summary>Answers the next showing of the entry dialog with Text, as an operator would.</summary>
+    Sub AnswerEntryDialog(ByVal Text As String)
+        Dim dlg = SolveRo.My.MyProject.Forms.frmMasterEntery
+        Dim h As EventHandler = Nothing
+        h = Sub()
+                If Not dlg.Visible Then Return
+                RemoveHandler dlg.VisibleChanged, h
+                dlg.BeginInvoke(Sub()
+                                    If Text IsNot Nothing Then dlg.TextBox1.Text = Text
+                                    dlg.cmdOK.PerformClick()
+                                End Sub)
+            End Sub
+        AddHandler dlg.VisibleChanged, h
+    End Sub
+End Module
