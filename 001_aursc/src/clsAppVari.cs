@@ -119,12 +119,12 @@ namespace aursc
                 // is padded rather than trimmed to lNumberOfBytesRead.
                 string Left = Strings.Space(1000);
                 string sAgent = "OpenInetURL";
-                string sProxyName = null;
-                string sProxyBypass = null;
-                // Access type 1 is INTERNET_OPEN_TYPE_DIRECT, which connects without a proxy. Null
-                // proxy name and bypass strings go with that mode.
+                string sProxyName = "";
+                string sProxyBypass = "";
+                // Access type 1 is INTERNET_OPEN_TYPE_DIRECT, which connects without a proxy. Empty
+                // proxy name and bypass strings go with that mode (Mono cannot copy a null VBByRefStr back).
                 int hInternetSession = InternetOpen(ref sAgent, 1, ref sProxyName, ref sProxyBypass, 0);
-                string lpszHeaders = null;
+                string lpszHeaders = "";
                 // Int32.MinValue is 0x80000000, WinINet's INTERNET_FLAG_RELOAD, so the page is
                 // fetched from the server rather than from the local cache.
                 int hInet = InternetOpenUrl(hInternetSession, ref weburl, ref lpszHeaders, 0, System.Int32.MinValue, 0);
