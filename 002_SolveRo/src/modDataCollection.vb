@@ -24,15 +24,17 @@ Partial Module modDataCollection
 	''' <summary>
 	''' Loads the allowed sites for profile CGID into the wizard list and into UALLOW_SITE_URL.
 	''' </summary>
-	Public Sub Fill_WebAllowList(ByVal CGID As Integer)
+	Public Sub Fill_WebAllowList(ByVal CGID As Integer, Optional ByVal lvList As System.Windows.Forms.ListView = Nothing)
 		On Error Resume Next
+		' The list is frmWizard's unless another form hands on its own.
+		If lvList Is Nothing Then lvList = frmWizard.lvAllowWebsite
 		Dim rsWebAllowList As ADODB.Recordset
 		rsWebAllowList = New ADODB.Recordset
 		Dim RI As Integer
 		UALLOW_SITE_URL = "" 'Clear Previous Name List
 		' The list must be cleared before the loop so that item RI is the row just added and gets
 		' that row's Tag.
-		frmWizard.lvAllowWebsite.Items.Clear()
+		lvList.Items.Clear()
 		' A client-side cursor makes RecordCount the real row count, which the loop bound relies
 		' on.
 		rsWebAllowList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
@@ -47,8 +49,8 @@ Partial Module modDataCollection
 					UALLOW_SITE_URL = UALLOW_SITE_URL & "[" & rsWebAllowList.Fields("U_Allowed_URL").Value.ToString & "];"
 				End If
 				' Only the display is uppercased; the filter string keeps the stored case.
-				frmWizard.lvAllowWebsite.Items.Add(UCase(rsWebAllowList.Fields("U_Allowed_URL").Value))
-				frmWizard.lvAllowWebsite.Items.Item(RI).Tag = CInt(rsWebAllowList.Fields("UAID").Value)
+				lvList.Items.Add(UCase(rsWebAllowList.Fields("U_Allowed_URL").Value))
+				lvList.Items.Item(RI).Tag = CInt(rsWebAllowList.Fields("UAID").Value)
 				rsWebAllowList.MoveNext()
 			Next
 		End If
@@ -56,13 +58,15 @@ Partial Module modDataCollection
 		rsWebAllowList = Nothing
 		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_WebAllowList:modDataCollection")
 	End Sub
-	Public Sub Fill_WebBlockList(ByVal CGID As Integer)
+	Public Sub Fill_WebBlockList(ByVal CGID As Integer, Optional ByVal lvList As System.Windows.Forms.ListView = Nothing)
 		On Error Resume Next
+		' The list is frmWizard's unless another form hands on its own.
+		If lvList Is Nothing Then lvList = frmWizard.lvBlockWebsite
 		Dim rsWebBlock As ADODB.Recordset
 		rsWebBlock = New ADODB.Recordset
 		Dim RI As Integer
 		UBLOCK_SITE_URL = ""
-		frmWizard.lvBlockWebsite.Items.Clear()
+		lvList.Items.Clear()
 		rsWebBlock.CursorLocation = ADODB.CursorLocationEnum.adUseClient
 		rsWebBlock.Open("Select * from tblUBlock_URL where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 		If rsWebBlock.RecordCount > 0 Then
@@ -72,8 +76,8 @@ Partial Module modDataCollection
 				Else
 					UBLOCK_SITE_URL = UBLOCK_SITE_URL & "[" & rsWebBlock.Fields("U_Blocked_URL").Value.ToString & "];"
 				End If
-				frmWizard.lvBlockWebsite.Items.Add(UCase(rsWebBlock.Fields("U_Blocked_URL").Value.ToString))
-				frmWizard.lvBlockWebsite.Items.Item(RI).Tag = CInt(rsWebBlock.Fields("UBID").Value)
+				lvList.Items.Add(UCase(rsWebBlock.Fields("U_Blocked_URL").Value.ToString))
+				lvList.Items.Item(RI).Tag = CInt(rsWebBlock.Fields("UBID").Value)
 				rsWebBlock.MoveNext()
 			Next
 		End If
@@ -173,20 +177,22 @@ Partial Module modDataCollection
 	''' Blocked words for profile CGID use the leading-";" format. For example, "x" and "y" give
 	''' ";[x];[y]".
 	''' </summary>
-	Public Sub Fill_BlockWord(ByVal CGID As Integer)
+	Public Sub Fill_BlockWord(ByVal CGID As Integer, Optional ByVal lvList As System.Windows.Forms.ListView = Nothing)
 		On Error Resume Next
+		' The list is frmWizard's unless another form hands on its own.
+		If lvList Is Nothing Then lvList = frmWizard.lvBlockWordList
 		Dim rsBlockWord As ADODB.Recordset
 		rsBlockWord = New ADODB.Recordset
 		Dim RI As Integer
 		BLOCK_KEYWORD = ""
-		frmWizard.lvBlockWordList.Items.Clear()
+		lvList.Items.Clear()
 		rsBlockWord.CursorLocation = ADODB.CursorLocationEnum.adUseClient
 		rsBlockWord.Open("Select * from tblUBlock_Words where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 		If rsBlockWord.RecordCount > 0 Then
 			For RI = 0 To rsBlockWord.RecordCount - 1
 				BLOCK_KEYWORD = BLOCK_KEYWORD & ";[" & rsBlockWord.Fields("BWORD").Value & "]"
-				frmWizard.lvBlockWordList.Items.Add(UCase(rsBlockWord.Fields("BWORD").Value))
-				frmWizard.lvBlockWordList.Items.Item(RI).Tag = rsBlockWord.Fields("BWID").Value
+				lvList.Items.Add(UCase(rsBlockWord.Fields("BWORD").Value))
+				lvList.Items.Item(RI).Tag = rsBlockWord.Fields("BWID").Value
 				rsBlockWord.MoveNext()
 			Next
 		End If
@@ -198,20 +204,22 @@ Partial Module modDataCollection
 	''' Watched sites for profile CGID also use the leading-";" form, not the "[url];" form of the
 	''' allow and block lists.
 	''' </summary>
-	Public Sub Fill_WatchWebSite(ByVal CGID As Integer)
+	Public Sub Fill_WatchWebSite(ByVal CGID As Integer, Optional ByVal lvList As System.Windows.Forms.ListView = Nothing)
 		On Error Resume Next
+		' The list is frmWizard's unless another form hands on its own.
+		If lvList Is Nothing Then lvList = frmWizard.lvWatchWebsiteList
 		Dim rsWatch As ADODB.Recordset
 		rsWatch = New ADODB.Recordset
 		Dim RI As Integer
 		WATCH_WEBSITE = ""
-		frmWizard.lvWatchWebsiteList.Items.Clear()
+		lvList.Items.Clear()
 		rsWatch.CursorLocation = ADODB.CursorLocationEnum.adUseClient
 		rsWatch.Open("Select * from tblUWatch_Web where PROID=" & CGID, RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 		If rsWatch.RecordCount > 0 Then
 			For RI = 0 To rsWatch.RecordCount - 1
 				WATCH_WEBSITE = WATCH_WEBSITE & ";[" & rsWatch.Fields("Watch_URL").Value & "]"
-				frmWizard.lvWatchWebsiteList.Items.Add(UCase(rsWatch.Fields("Watch_URL").Value))
-				frmWizard.lvWatchWebsiteList.Items.Item(RI).Tag = rsWatch.Fields("WWID").Value
+				lvList.Items.Add(UCase(rsWatch.Fields("Watch_URL").Value))
+				lvList.Items.Item(RI).Tag = rsWatch.Fields("WWID").Value
 				rsWatch.MoveNext()
 			Next
 		End If
