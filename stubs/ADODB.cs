@@ -98,8 +98,19 @@ namespace ADODB
 
     public class Field
     {
-        public string Name { get; internal set; }
-        public object Value { get; internal set; }
+        private readonly Recordset rs;
+        private readonly int index;
+        internal Field(Recordset rs, int index) { this.rs = rs; this.index = index; }
+        public string Name { get { return rs.Names[index]; } }
+
+        public object Value
+        {
+            get
+            {
+                if (rs.EOF) throw new InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.");
+                return rs.Rows[rs.Position][index];
+            }
+        }
     }
 
     public class Fields
@@ -114,9 +125,8 @@ namespace ADODB
             get
             {
                 int i = Index is string ? rs.Names.FindIndex(n => string.Equals(n, (string)Index, StringComparison.OrdinalIgnoreCase)) : Convert.ToInt32(Index);
-                if (i < 0) throw new IndexOutOfRangeException("Item cannot be found in the collection: " + Index);
-                if (rs.EOF) throw new InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.");
-                return new Field { Name = rs.Names[i], Value = rs.Rows[rs.Position][i] };
+                if (i < 0 || i >= rs.Names.Count) throw new IndexOutOfRangeException("Item cannot be found in the collection: " + Index);
+                return new Field(rs, i);
             }
         }
     }

@@ -12,13 +12,15 @@ Module TestEnv
         Return APP_PATH
     End Function
 
-    ''' <summary>Answers the next showing of the entry dialog with Text, as an operator would.</summary>
-    Sub AnswerEntryDialog(ByVal Text As String)
+    ''' <summary>Answers the next showings of the entry dialog with Texts in turn, as an operator would (Nothing: untouched).</summary>
+    Sub AnswerEntryDialog(ByVal ParamArray Texts() As String)
         Dim dlg = SolveRo.My.MyProject.Forms.frmMasterEntery
+        Dim answers As New Queue(Of String)(If(Texts, {Nothing}))
         Dim h As EventHandler = Nothing
         h = Sub()
                 If Not dlg.Visible Then Return
-                RemoveHandler dlg.VisibleChanged, h
+                Dim Text As String = answers.Dequeue()
+                If answers.Count = 0 Then RemoveHandler dlg.VisibleChanged, h
                 dlg.BeginInvoke(Sub()
                                     If Text IsNot Nothing Then dlg.TextBox1.Text = Text
                                     dlg.cmdOK.PerformClick()
