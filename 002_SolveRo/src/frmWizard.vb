@@ -548,8 +548,11 @@ Partial Public Class frmWizard
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "OFF1.jpg")
-        Me.ImageList1.Images.SetKeyName(1, "ON.png")
+        ' The image stream is not in the resources; an empty list has no images to name.
+        If Me.ImageList1.Images.Count > 1 Then
+            Me.ImageList1.Images.SetKeyName(0, "OFF1.jpg")
+            Me.ImageList1.Images.SetKeyName(1, "ON.png")
+        End If
         '
         'Panel11
         '
