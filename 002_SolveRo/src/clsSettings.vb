@@ -198,6 +198,8 @@ Public Class clsSettings
         m_nThuMaxAllowedHour = My_GetSetting(APP_KEY, CStr(DepartmentID), "ThuMaxAllowed", 2)
         m_nFriMaxAllowedHour = My_GetSetting(APP_KEY, CStr(DepartmentID), "FriMaxAllowed", 2)
         m_nSatMaxAllowedHour = My_GetSetting(APP_KEY, CStr(DepartmentID), "SatMaxAllowed", 3)
+        ' The hours blocked each day, in the form of tblMGroupSettings' TimeStringValue default.
+        m_strTimeString = My_GetSetting(APP_KEY, CStr(DepartmentID), "TimeString", "Day0,Day1,Day2,Day3,Day4,Day5,Day6,")
         m_bMaxAllowWeekFlag = My_GetSetting(APP_KEY, CStr(DepartmentID), "MaxAllowWeek", True)
         m_nWeekMaxAllowedHour = My_GetSetting(APP_KEY, CStr(DepartmentID), "WeekMaxAllowed", 7)
         m_bMaxAllowMonthFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "MaxAllowMonth", True)
@@ -304,6 +306,7 @@ Public Class clsSettings
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "ThuMaxAllowed", m_nThuMaxAllowedHour)
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "FriMaxAllowed", m_nFriMaxAllowedHour)
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "SatMaxAllowed", m_nSatMaxAllowedHour)
+        My_SaveSetting(APP_KEY, CStr(DepartmentID), "TimeString", m_strTimeString)
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "MaxAllowWeek", m_bMaxAllowWeekFlag)
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "WeekMaxAllowed", m_nWeekMaxAllowedHour)
         My_SaveSetting(APP_KEY, CStr(DepartmentID), "MaxAllowMonth", m_bMaxAllowMonthFlage)

@@ -252,4 +252,153 @@ Partial Module modDataCollection
 		rsGameList = Nothing
 		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_Game:modDataCollection")
 	End Sub
+	''' <summary>
+	''' The P2P application list is global, like the game list: it shows the application names, with
+	''' P2PID as each item's Tag.
+	''' </summary>
+	Public Sub Fill_P2PList()
+		On Error Resume Next
+		Dim rsP2PList As ADODB.Recordset
+		rsP2PList = New ADODB.Recordset
+		Dim RI As Integer
+		frmWizard.lvP2PList.Items.Clear()
+		rsP2PList.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsP2PList.Open("Select * from tblMP2P_Application", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		If rsP2PList.RecordCount > 0 Then
+			For RI = 0 To rsP2PList.RecordCount - 1
+				frmWizard.lvP2PList.Items.Add(UCase(rsP2PList.Fields("App_Name").Value))
+				frmWizard.lvP2PList.Items.Item(RI).Tag = CInt(rsP2PList.Fields("P2PID").Value)
+				rsP2PList.MoveNext()
+			Next
+		End If
+		rsP2PList.Close()
+		rsP2PList = Nothing
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_P2PList:modDataCollection")
+	End Sub
+	''' <summary>
+	''' Asks through the entry dialog for one entry of a list and stores it in column strColumn of table
+	''' strTable. A per-group list passes the group's id as CGID, stored as the row's PROID (group ids
+	''' start at 1, so 0 means a global list). A program list passes its exe column as strExeColumn, and
+	''' the dialog then asks for the exe too. An empty or untouched box stores nothing and gives False;
+	''' the caller fills its list again when this gives True.
+	''' </summary>
+	Public Function Add_ListEntry(ByVal strTable As String, ByVal strColumn As String, ByVal strHeader As String, Optional ByVal CGID As Integer = 0, Optional ByVal strExeColumn As String = "") As Boolean
+		On Error Resume Next
+		Dim strEntry As String
+		Dim strExe As String = ""
+		Dim cmdAdd As New ADODB.Command
+		strEntry = Trim(AddDataFormData("Add", strHeader, ""))
+		If strEntry = "" Then Exit Function
+		If strExeColumn <> "" Then
+			strExe = Trim(AddDataFormData("Add", "Program file of " & strEntry, "For example: program.exe"))
+			If strExe = "" Then Exit Function
+		End If
+		cmdAdd.ActiveConnection = RSSqlConn
+		If strExeColumn <> "" Then
+			cmdAdd.CommandText = "INSERT INTO " & strTable & " (" & strColumn & ", " & strExeColumn & ") VALUES (?, ?)"
+			cmdAdd.Execute(, New Object() {strEntry, strExe})
+		ElseIf CGID <> 0 Then
+			cmdAdd.CommandText = "INSERT INTO " & strTable & " (PROID, " & strColumn & ") VALUES (?, ?)"
+			cmdAdd.Execute(, New Object() {CGID, strEntry})
+		Else
+			cmdAdd.CommandText = "INSERT INTO " & strTable & " (" & strColumn & ") VALUES (?)"
+			cmdAdd.Execute(, New Object() {strEntry})
+		End If
+		Add_ListEntry = (Err.Number = 0)
+		If Err.Number <> 0 Then AddErrorLog(Err, "Add_ListEntry:modDataCollection")
+	End Function
+	''' <summary>
+	''' Deletes from strTable the row of lvList's selected item, whose Tag holds the row's id in column
+	''' strIdColumn. With nothing selected it deletes nothing and gives False; the caller fills its list
+	''' again when this gives True.
+	''' </summary>
+	Public Function Remove_ListEntry(ByVal lvList As System.Windows.Forms.ListView, ByVal strTable As String, ByVal strIdColumn As String) As Boolean
+		On Error Resume Next
+		Dim cmdRemove As New ADODB.Command
+		If lvList.SelectedItems.Count = 0 Then Exit Function
+		cmdRemove.ActiveConnection = RSSqlConn
+		cmdRemove.CommandText = "DELETE FROM " & strTable & " WHERE " & strIdColumn & " = ?"
+		cmdRemove.Execute(, New Object() {lvList.SelectedItems(0).Tag})
+		Remove_ListEntry = (Err.Number = 0)
+		If Err.Number <> 0 Then AddErrorLog(Err, "Remove_ListEntry:modDataCollection")
+	End Function
+	''' <summary>
+	''' Draws the week on msGrid: the hours 0 to 23 across, Sunday (Day0) to Saturday (Day6) down, an
+	''' allowed hour green and a blocked one red. TimeString, as clsSettings.m_strTimeString keeps it,
+	''' holds one entry a day, each ended by ",": "Day" and the day's number, then ":" and each blocked
+	''' hour. For example, "Day0:8:9,Day1,Day2,Day3,Day4,Day5,Day6," blocks Sunday from 8 to 10 o'clock,
+	''' and the default "Day0,Day1,Day2,Day3,Day4,Day5,Day6," blocks no hour.
+	''' </summary>
+	Public Sub Fill_TimeGrid(ByVal msGrid As AxMSFlexGridLib.AxMSFlexGrid, ByVal TimeString As String)
+		On Error Resume Next
+		Dim DI As Integer
+		Dim HI As Integer
+		Dim strDay() As String
+		msGrid.Rows = 8
+		msGrid.Cols = 25
+		msGrid.set_ColWidth(0, 600)
+		For HI = 0 To 23
+			msGrid.set_ColWidth(HI + 1, 270)
+			msGrid.set_TextMatrix(0, HI + 1, CStr(HI))
+		Next
+		For DI = 0 To 6
+			msGrid.set_TextMatrix(DI + 1, 0, WeekdayName(DI + 1, True, FirstDayOfWeek.Sunday))
+			For HI = 0 To 23
+				msGrid.Row = DI + 1
+				msGrid.Col = HI + 1
+				msGrid.CellBackColor = Color.LimeGreen
+			Next
+		Next
+		For Each strEntry As String In Split(TimeString, ",")
+			strDay = Split(strEntry, ":")
+			If strDay(0) Like "Day#" Then
+				For HI = 1 To UBound(strDay)
+					msGrid.Row = CInt(Mid(strDay(0), 4)) + 1
+					msGrid.Col = CInt(strDay(HI)) + 1
+					msGrid.CellBackColor = Color.Red
+				Next
+			End If
+		Next
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_TimeGrid:modDataCollection")
+	End Sub
+	''' <summary>
+	''' Marks the hours selected in msGrid (from Row/Col to RowSel/ColSel) blocked (red) or allowed
+	''' (green); a selection that takes in the day names or the hour numbers marks the hours beside them.
+	''' </summary>
+	Public Sub Mark_TimeGrid(ByVal msGrid As AxMSFlexGridLib.AxMSFlexGrid, ByVal bBlock As Boolean)
+		On Error Resume Next
+		Dim RI As Integer
+		Dim CI As Integer
+		Dim R1 As Integer = Math.Max(1, Math.Min(msGrid.Row, msGrid.RowSel))
+		Dim R2 As Integer = Math.Max(msGrid.Row, msGrid.RowSel)
+		Dim C1 As Integer = Math.Max(1, Math.Min(msGrid.Col, msGrid.ColSel))
+		Dim C2 As Integer = Math.Max(msGrid.Col, msGrid.ColSel)
+		For RI = R1 To R2
+			For CI = C1 To C2
+				msGrid.Row = RI
+				msGrid.Col = CI
+				msGrid.CellBackColor = IIf(bBlock, Color.Red, Color.LimeGreen)
+			Next
+		Next
+		If Err.Number <> 0 Then AddErrorLog(Err, "Mark_TimeGrid:modDataCollection")
+	End Sub
+	''' <summary>
+	''' The marks of msGrid as a time string in the form Fill_TimeGrid reads.
+	''' </summary>
+	Public Function Get_TimeString(ByVal msGrid As AxMSFlexGridLib.AxMSFlexGrid) As String
+		On Error Resume Next
+		Dim DI As Integer
+		Dim HI As Integer
+		Get_TimeString = ""
+		For DI = 0 To 6
+			Get_TimeString = Get_TimeString & "Day" & DI
+			For HI = 0 To 23
+				msGrid.Row = DI + 1
+				msGrid.Col = HI + 1
+				If msGrid.CellBackColor = Color.Red Then Get_TimeString = Get_TimeString & ":" & HI
+			Next
+			Get_TimeString = Get_TimeString & ","
+		Next
+		If Err.Number <> 0 Then AddErrorLog(Err, "Get_TimeString:modDataCollection")
+	End Function
 End Module
