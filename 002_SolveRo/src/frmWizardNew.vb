@@ -200,6 +200,7 @@ Partial Public Class frmWizardNew
         Fill_WebBlockList(CGID, lvBlockWebsite)
         Fill_BlockWord(CGID, lvBlockWordList)
         Fill_WatchWebSite(CGID, lvWatchWebsiteList)
+        Fill_TimeGrid(msTimeGrid, Settings.m_strTimeString)
     End Sub
 
     ''' <summary>
@@ -231,6 +232,8 @@ Partial Public Class frmWizardNew
             SetYesNo(rbPrivacy_Y, rbPrivacy_N, .m_bBlockWordUsageFlage)
             chkTakeWordScreenshotWord.Checked = .m_bTakeWordScreenshotWordFlage
             SetYesNo(rbWatch_Y, rbWatch_N, .m_bEnableWatchWebFlage)
+            gbPrivacy.Visible = rbPrivacy_Y.Checked
+            gbWatch.Visible = rbWatch_Y.Checked
             SetYesNo(rbPCShut_Down_Y, rbPCShut_Down_N, .m_bShutDownSystemFlage)
             ' The stored times carry no day; the pickers take today's.
             dtShutDownTimeFrom.Value = Today.Add(.m_dShutDownTimeFrom.TimeOfDay)
@@ -324,6 +327,7 @@ Partial Public Class frmWizardNew
             .m_bAUPBroOpenFlage = chkAUPBroOpen.Checked
             ' A new AUP message replaces the current one; an empty box keeps it.
             If txtAupNewMsg.Text <> "" Then .m_strAUPMessage = txtAupNewMsg.Text
+            .m_strTimeString = Get_TimeString(msTimeGrid)
         End With
         If Err.Number <> 0 Then AddErrorLog(Err, "GetSettings:frmWizardNew")
     End Sub
@@ -398,6 +402,52 @@ Partial Public Class frmWizardNew
 
     Private Sub cmdClosegbTimeManagementChield_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClosegbTimeManagementChield.Click
         gbTimeManagementChield.Visible = False
+    End Sub
+
+    ''' <summary>Yes shows the box of blocked words, or of watched websites, that the question is about.</summary>
+    Private Sub rbPrivacyWatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPrivacy_Y.Click, rbPrivacy_N.Click, rbWatch_Y.Click, rbWatch_N.Click
+        gbPrivacy.Visible = rbPrivacy_Y.Checked
+        gbWatch.Visible = rbWatch_Y.Checked
+    End Sub
+
+    Private Sub cmdWebAllow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWebAllow.Click
+        If Add_ListEntry("tblUAllow_URL", "U_Allowed_URL", "Website to allow", GroupID) Then Fill_WebAllowList(GroupID, lvAllowWebsite)
+    End Sub
+
+    Private Sub cmdRemoveAllowWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveAllowWebsite.Click
+        If Remove_ListEntry(lvAllowWebsite, "tblUAllow_URL", "UAID") Then Fill_WebAllowList(GroupID, lvAllowWebsite)
+    End Sub
+
+    Private Sub cmdWebBlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWebBlock.Click
+        If Add_ListEntry("tblUBlock_URL", "U_Blocked_URL", "Website to block", GroupID) Then Fill_WebBlockList(GroupID, lvBlockWebsite)
+    End Sub
+
+    Private Sub cmdRemoveBlockWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveBlockWebsite.Click
+        If Remove_ListEntry(lvBlockWebsite, "tblUBlock_URL", "UBID") Then Fill_WebBlockList(GroupID, lvBlockWebsite)
+    End Sub
+
+    Private Sub cmdAddBlockWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddBlockWord.Click
+        If Add_ListEntry("tblUBlock_Words", "BWord", "Word or phrase to block", GroupID) Then Fill_BlockWord(GroupID, lvBlockWordList)
+    End Sub
+
+    Private Sub cmdRemoveBlockWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveBlockWord.Click
+        If Remove_ListEntry(lvBlockWordList, "tblUBlock_Words", "BWID") Then Fill_BlockWord(GroupID, lvBlockWordList)
+    End Sub
+
+    Private Sub cmdWatchWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWatchWebsite.Click
+        If Add_ListEntry("tblUWatch_Web", "Watch_URL", "Website to watch", GroupID) Then Fill_WatchWebSite(GroupID, lvWatchWebsiteList)
+    End Sub
+
+    Private Sub cmdRemoveWatchWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveWatchWebsite.Click
+        If Remove_ListEntry(lvWatchWebsiteList, "tblUWatch_Web", "WWID") Then Fill_WatchWebSite(GroupID, lvWatchWebsiteList)
+    End Sub
+
+    Private Sub cmdTimeAllow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTimeAllow.Click
+        Mark_TimeGrid(msTimeGrid, False)
+    End Sub
+
+    Private Sub cmdTimeBlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTimeBlock.Click
+        Mark_TimeGrid(msTimeGrid, True)
     End Sub
 
 End Class

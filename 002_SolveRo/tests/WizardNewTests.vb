@@ -107,4 +107,35 @@ Public Class WizardNewTests
             f.Close()
         End Try
     End Sub
+    <Fact>
+    Public Sub TheListsTakeAndDropEntriesAndTheGridKeepsItsMarks()
+        UseFreshDatabase()
+        Dim s As New clsSettings
+        s.LOAD_SETTING(1)
+        s.m_strTimeString = "Day0,Day1,Day2,Day3,Day4,Day5,Day6,"
+        s.SAVE_SETTING(1)
+        Dim f = SolveRo.My.MyProject.Forms.frmWizardNew
+        f.Show()
+        For i = 2 To 5
+            f.cmdNext.PerformClick()
+        Next
+        f.rbPrivacy_Y.PerformClick()
+        Assert.True(f.gbPrivacy.Visible)
+        AnswerEntryDialog("secret")
+        f.cmdAddBlockWord.PerformClick()
+        Assert.Equal("SECRET", f.lvBlockWordList.Items(0).Text)
+        Assert.Equal(";[secret]", BLOCK_KEYWORD)
+        f.lvBlockWordList.Items(0).Selected = True
+        f.cmdRemoveBlockWord.PerformClick()
+        Assert.Empty(f.lvBlockWordList.Items)
+        f.cmdNext.PerformClick()
+        f.msTimeGrid.Row = 2
+        f.msTimeGrid.Col = 9
+        f.cmdTimeBlock.PerformClick()
+        For i = 7 To 10
+            f.cmdNext.PerformClick()
+        Next
+        s.LOAD_SETTING(1)
+        Assert.Equal("Day0,Day1:8,Day2,Day3,Day4,Day5,Day6,", s.m_strTimeString)
+    End Sub
 End Class
