@@ -17,17 +17,7 @@ Partial Public Class frmWizard
 	''' <summary>Lists the groups and fills the global lists; the first view is the choice of a group.</summary>
 	Private Sub frmWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		On Error Resume Next
-		Dim rsGroup As New ADODB.Recordset
-		cbGroupName.Items.Clear()
-		GroupIDs.Clear()
-		rsGroup.CursorLocation = ADODB.CursorLocationEnum.adUseClient
-		rsGroup.Open("Select * from tblPC_Group", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-		Do While Not rsGroup.EOF
-			cbGroupName.Items.Add(rsGroup.Fields("GroupName").Value.ToString)
-			GroupIDs.Add(CInt(rsGroup.Fields("CGID").Value))
-			rsGroup.MoveNext()
-		Loop
-		rsGroup.Close()
+		Fill_GroupList(cbGroupName, GroupIDs)
 		Fill_MediaList()
 		Fill_FilterKeyword()
 		Fill_Game()
@@ -73,19 +63,6 @@ Partial Public Class frmWizard
 	''' <summary>A time of day of the settings, on today's date, as a time picker holds it.</summary>
 	Private Function TimeOnToday(ByVal dTime As Date) As Date
 		Return Today.Add(dTime.TimeOfDay)
-	End Function
-
-	''' <summary>A chat flag is 0 to monitor, 1 to block and 2 to do nothing.</summary>
-	Private Sub ShowChat(ByVal nFlag As Integer, ByVal rbMonitor As RadioButton, ByVal rbBlock As RadioButton, ByVal rbNothing As RadioButton)
-		rbMonitor.Checked = (nFlag = 0)
-		rbBlock.Checked = (nFlag = 1)
-		rbNothing.Checked = (nFlag = 2)
-	End Sub
-
-	Private Function ChatFlag(ByVal rbBlock As RadioButton, ByVal rbNothing As RadioButton) As Integer
-		If rbBlock.Checked Then Return 1
-		If rbNothing.Checked Then Return 2
-		Return 0
 	End Function
 
 	Private Sub SettingsToControls()

@@ -120,7 +120,7 @@ Partial Public Class frmWizardNew
     Private Sub frmWizardNew_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         Frames = New GroupBox() {gbGroupSelection, gbIMBrowser, gbBlockSettings, gbWebsiteList, gbPrivacyWatchWeb, gbTimeManagement, gbMonitoring, gbAUP, gbGroupSelection}
-        Fill_GroupList()
+        Fill_GroupList(cbGroupName, GroupIDs)
         If cbGroupName.Items.Count > 0 Then
             cbGroupName.SelectedIndex = 0
             LoadGroup(GroupIDs(0))
@@ -128,25 +128,6 @@ Partial Public Class frmWizardNew
         FNO = 1
         ShowFrame()
         If Err.Number <> 0 Then AddErrorLog(Err, "frmWizardNew_Load:frmWizardNew")
-    End Sub
-
-    Private Sub Fill_GroupList()
-        On Error Resume Next
-        Dim rsGroup As ADODB.Recordset
-        rsGroup = New ADODB.Recordset
-        Dim RI As Integer
-        cbGroupName.Items.Clear()
-        GroupIDs.Clear()
-        rsGroup.CursorLocation = ADODB.CursorLocationEnum.adUseClient
-        rsGroup.Open("Select * from tblPC_Group", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-        For RI = 0 To rsGroup.RecordCount - 1
-            cbGroupName.Items.Add(rsGroup.Fields("GroupName").Value.ToString)
-            GroupIDs.Add(CInt(rsGroup.Fields("CGID").Value))
-            rsGroup.MoveNext()
-        Next
-        rsGroup.Close()
-        rsGroup = Nothing
-        If Err.Number <> 0 Then AddErrorLog(Err, "Fill_GroupList:frmWizardNew")
     End Sub
 
     ''' <summary>Shows frame FNO alone; Back is off on the first frame and Next finishes on the last.</summary>
@@ -210,14 +191,14 @@ Partial Public Class frmWizardNew
     Private Sub SetControls()
         On Error Resume Next
         With Settings
-            SetChat(rbAolBlock, rbAOLMonitor, rbAolNothing, .m_nChatAOLFlag)
-            SetChat(rbICQBlock, rbICQMonitor, rbICQNothing, .m_nChatICQFlag)
-            SetChat(rbJabbarBlock, rbJabberMonitor, rbJabberNothing, .m_nChatJabberFlag)
-            SetChat(rbMSNBlock, rbMSNMonitor, rbMSNNothing, .m_nChatMSNFlag)
-            SetChat(rbTrillianBlock, rbTrillainMonitor, rbTrillianNothing, .m_nChatTrillentFlag)
-            SetChat(rbYahooBlock, rbYahooMonitor, rbYahooNothing, .m_nChatYahooFlag)
-            SetChat(rbGoogleBlock, rbGoogleMonitor, rbGoogleNothing, .m_nChatGoogleFlag)
-            SetChat(rbSkypeBlock, rbSkypeMonitor, rbSkypeNothing, .m_nChatSkypeFlag)
+            ShowChat(.m_nChatAOLFlag, rbAOLMonitor, rbAolBlock, rbAolNothing)
+            ShowChat(.m_nChatICQFlag, rbICQMonitor, rbICQBlock, rbICQNothing)
+            ShowChat(.m_nChatJabberFlag, rbJabberMonitor, rbJabbarBlock, rbJabberNothing)
+            ShowChat(.m_nChatMSNFlag, rbMSNMonitor, rbMSNBlock, rbMSNNothing)
+            ShowChat(.m_nChatTrillentFlag, rbTrillainMonitor, rbTrillianBlock, rbTrillianNothing)
+            ShowChat(.m_nChatYahooFlag, rbYahooMonitor, rbYahooBlock, rbYahooNothing)
+            ShowChat(.m_nChatGoogleFlag, rbGoogleMonitor, rbGoogleBlock, rbGoogleNothing)
+            ShowChat(.m_nChatSkypeFlag, rbSkypeMonitor, rbSkypeBlock, rbSkypeNothing)
             chkFieFox.Checked = .m_bFireFoxFlag
             chkNetscape.Checked = .m_bNetscapeFlag
             chkOpera.Checked = .m_bOperaFlag
@@ -275,14 +256,14 @@ Partial Public Class frmWizardNew
     Private Sub GetSettings()
         On Error Resume Next
         With Settings
-            .m_nChatAOLFlag = ChatFlag(rbAolBlock, rbAOLMonitor)
-            .m_nChatICQFlag = ChatFlag(rbICQBlock, rbICQMonitor)
-            .m_nChatJabberFlag = ChatFlag(rbJabbarBlock, rbJabberMonitor)
-            .m_nChatMSNFlag = ChatFlag(rbMSNBlock, rbMSNMonitor)
-            .m_nChatTrillentFlag = ChatFlag(rbTrillianBlock, rbTrillainMonitor)
-            .m_nChatYahooFlag = ChatFlag(rbYahooBlock, rbYahooMonitor)
-            .m_nChatGoogleFlag = ChatFlag(rbGoogleBlock, rbGoogleMonitor)
-            .m_nChatSkypeFlag = ChatFlag(rbSkypeBlock, rbSkypeMonitor)
+            .m_nChatAOLFlag = ChatFlag(rbAolBlock, rbAolNothing)
+            .m_nChatICQFlag = ChatFlag(rbICQBlock, rbICQNothing)
+            .m_nChatJabberFlag = ChatFlag(rbJabbarBlock, rbJabberNothing)
+            .m_nChatMSNFlag = ChatFlag(rbMSNBlock, rbMSNNothing)
+            .m_nChatTrillentFlag = ChatFlag(rbTrillianBlock, rbTrillianNothing)
+            .m_nChatYahooFlag = ChatFlag(rbYahooBlock, rbYahooNothing)
+            .m_nChatGoogleFlag = ChatFlag(rbGoogleBlock, rbGoogleNothing)
+            .m_nChatSkypeFlag = ChatFlag(rbSkypeBlock, rbSkypeNothing)
             .m_bFireFoxFlag = chkFieFox.Checked
             .m_bNetscapeFlag = chkNetscape.Checked
             .m_bOperaFlag = chkOpera.Checked
@@ -336,18 +317,6 @@ Partial Public Class frmWizardNew
         rbYes.Checked = bYes
         rbNo.Checked = Not bYes
     End Sub
-
-    Private Sub SetChat(ByVal rbBlock As RadioButton, ByVal rbMonitor As RadioButton, ByVal rbNothing As RadioButton, ByVal nFlag As Integer)
-        rbBlock.Checked = (nFlag = 1)
-        rbMonitor.Checked = (nFlag = 0)
-        rbNothing.Checked = (nFlag = 2)
-    End Sub
-
-    Private Function ChatFlag(ByVal rbBlock As RadioButton, ByVal rbMonitor As RadioButton) As Integer
-        If rbBlock.Checked Then Return 1
-        If rbMonitor.Checked Then Return 0
-        Return 2
-    End Function
 
     ''' <summary>Shows each summary line ON or OFF from the settings.</summary>
     Private Sub ShowSummary()

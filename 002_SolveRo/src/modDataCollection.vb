@@ -401,4 +401,35 @@ Partial Module modDataCollection
 		Next
 		If Err.Number <> 0 Then AddErrorLog(Err, "Get_TimeString:modDataCollection")
 	End Function
+	''' <summary>A chat flag is 0 to monitor, 1 to block and 2 to do nothing.</summary>
+	Public Sub ShowChat(ByVal nFlag As Integer, ByVal rbMonitor As RadioButton, ByVal rbBlock As RadioButton, ByVal rbNothing As RadioButton)
+		rbMonitor.Checked = (nFlag = 0)
+		rbBlock.Checked = (nFlag = 1)
+		rbNothing.Checked = (nFlag = 2)
+	End Sub
+
+	Public Function ChatFlag(ByVal rbBlock As RadioButton, ByVal rbNothing As RadioButton) As Integer
+		If rbBlock.Checked Then Return 1
+		If rbNothing.Checked Then Return 2
+		Return 0
+	End Function
+
+	''' <summary>
+	''' Lists the groups of tblPC_Group in cbGroup, with each group's CGID at the same index of GroupIDs.
+	''' </summary>
+	Public Sub Fill_GroupList(ByVal cbGroup As System.Windows.Forms.ComboBox, ByVal GroupIDs As List(Of Integer))
+		On Error Resume Next
+		Dim rsGroup As New ADODB.Recordset
+		cbGroup.Items.Clear()
+		GroupIDs.Clear()
+		rsGroup.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+		rsGroup.Open("Select * from tblPC_Group", RSSqlConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+		Do While Not rsGroup.EOF
+			cbGroup.Items.Add(rsGroup.Fields("GroupName").Value.ToString)
+			GroupIDs.Add(CInt(rsGroup.Fields("CGID").Value))
+			rsGroup.MoveNext()
+		Loop
+		rsGroup.Close()
+		If Err.Number <> 0 Then AddErrorLog(Err, "Fill_GroupList:modDataCollection")
+	End Sub
 End Module
