@@ -157,7 +157,9 @@ Partial Class frmMain
         '
         'IP_SERVER
         '
+        Me.IP_SERVER.Location = New System.Drawing.Point(700, 0)
         Me.IP_SERVER.Name = "IP_SERVER"
+        Me.IP_SERVER.Size = New System.Drawing.Size(28, 28)
         '
         'TabControlServerSettings
         '

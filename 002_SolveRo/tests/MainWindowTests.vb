@@ -25,12 +25,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MainWindow_PlacesEveryControl()
         Dim frm = OpenMainWindow()
-        For Each p In GetType(frmMain).GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Where(Function(x) x.DeclaringType Is GetType(frmMain))
-            Dim v = p.GetValue(frm)
-            If TypeOf v Is Control AndAlso Not TypeOf v Is ToolStripDropDown Then Assert.True(CType(v, Control).Parent IsNot Nothing, p.Name)
-            If TypeOf v Is ToolStripItem Then Assert.True(CType(v, ToolStripItem).Owner IsNot Nothing, p.Name)
-            If TypeOf v Is System.ComponentModel.Component Then Assert.True(v IsNot Nothing, p.Name)
-        Next
+        Assert.Empty(UnplacedControls(frm))
         Assert.Equal("Group1", frm.tvMain.Nodes(0).Text)
         Assert.Same(frm.CMenuWorkstation, frm.lvComputer.ContextMenuStrip)
         frm.Close()

@@ -28,4 +28,16 @@ Module TestEnv
             End Sub
         AddHandler dlg.VisibleChanged, h
     End Sub
+
+    ''' <summary>The names of the form's controls that stand in no container or have no size, and its tool strip items with no owner.</summary>
+    Function UnplacedControls(ByVal frm As Form) As List(Of String)
+        Dim names As New List(Of String)
+        For Each p In frm.GetType().GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
+            Dim v = p.GetValue(frm)
+            If TypeOf v Is ToolStripDropDown Then Continue For
+            If TypeOf v Is Control AndAlso (v.Parent Is Nothing OrElse v.Width = 0 OrElse v.Height = 0) Then names.Add(p.Name)
+            If TypeOf v Is ToolStripItem AndAlso v.Owner Is Nothing Then names.Add(p.Name)
+        Next
+        Return names
+    End Function
 End Module

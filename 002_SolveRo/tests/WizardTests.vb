@@ -33,13 +33,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub EveryControlIsPlacedInAContainer()
-        For Each p In GetType(frmWizard).GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
-            If GetType(Control).IsAssignableFrom(p.PropertyType) Then
-                Dim c As Control = p.GetValue(f)
-                Assert.True(c.Parent IsNot Nothing, p.Name & " has no container")
-                Assert.True(c.Width > 0 AndAlso c.Height > 0, p.Name & " has no size")
-            End If
-        Next
+        Assert.Empty(UnplacedControls(f))
     End Sub
 
     <Fact>
