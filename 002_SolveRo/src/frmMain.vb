@@ -48,14 +48,6 @@ Public Class frmMain
         If Err.Number <> 0 Then AddErrorLog(Err, "Fill_ComputerList:frmMain")
     End Sub
 
-    ''' <summary>Runs new SQL with its values as parameters.</summary>
-    Private Sub ExecuteSQL(ByVal strSQL As String, ByVal ParamArray Values() As Object)
-        Dim cmd As New ADODB.Command
-        cmd.ActiveConnection = RSSqlConn
-        cmd.CommandText = strSQL
-        cmd.Execute(, Values)
-    End Sub
-
     Private Sub AddGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewGroupToolStripMenuItem.Click, AddGroupToolStripMenuItem.Click
         On Error Resume Next
         Dim strName As String = AddDataFormData("Add Group", "Group Name", "Enter the name of the new group.")

@@ -286,23 +286,18 @@ Partial Module modDataCollection
 		On Error Resume Next
 		Dim strEntry As String
 		Dim strExe As String = ""
-		Dim cmdAdd As New ADODB.Command
 		strEntry = Trim(AddDataFormData("Add", strHeader, ""))
 		If strEntry = "" Then Exit Function
 		If strExeColumn <> "" Then
 			strExe = Trim(AddDataFormData("Add", "Program file of " & strEntry, "For example: program.exe"))
 			If strExe = "" Then Exit Function
 		End If
-		cmdAdd.ActiveConnection = RSSqlConn
 		If strExeColumn <> "" Then
-			cmdAdd.CommandText = "INSERT INTO " & strTable & " (" & strColumn & ", " & strExeColumn & ") VALUES (?, ?)"
-			cmdAdd.Execute(, New Object() {strEntry, strExe})
+			ExecuteSQL("INSERT INTO " & strTable & " (" & strColumn & ", " & strExeColumn & ") VALUES (?, ?)", strEntry, strExe)
 		ElseIf CGID <> 0 Then
-			cmdAdd.CommandText = "INSERT INTO " & strTable & " (PROID, " & strColumn & ") VALUES (?, ?)"
-			cmdAdd.Execute(, New Object() {CGID, strEntry})
+			ExecuteSQL("INSERT INTO " & strTable & " (PROID, " & strColumn & ") VALUES (?, ?)", CGID, strEntry)
 		Else
-			cmdAdd.CommandText = "INSERT INTO " & strTable & " (" & strColumn & ") VALUES (?)"
-			cmdAdd.Execute(, New Object() {strEntry})
+			ExecuteSQL("INSERT INTO " & strTable & " (" & strColumn & ") VALUES (?)", strEntry)
 		End If
 		Add_ListEntry = (Err.Number = 0)
 		If Err.Number <> 0 Then AddErrorLog(Err, "Add_ListEntry:modDataCollection")
@@ -314,11 +309,8 @@ Partial Module modDataCollection
 	''' </summary>
 	Public Function Remove_ListEntry(ByVal lvList As System.Windows.Forms.ListView, ByVal strTable As String, ByVal strIdColumn As String) As Boolean
 		On Error Resume Next
-		Dim cmdRemove As New ADODB.Command
 		If lvList.SelectedItems.Count = 0 Then Exit Function
-		cmdRemove.ActiveConnection = RSSqlConn
-		cmdRemove.CommandText = "DELETE FROM " & strTable & " WHERE " & strIdColumn & " = ?"
-		cmdRemove.Execute(, New Object() {lvList.SelectedItems(0).Tag})
+		ExecuteSQL("DELETE FROM " & strTable & " WHERE " & strIdColumn & " = ?", lvList.SelectedItems(0).Tag)
 		Remove_ListEntry = (Err.Number = 0)
 		If Err.Number <> 0 Then AddErrorLog(Err, "Remove_ListEntry:modDataCollection")
 	End Function

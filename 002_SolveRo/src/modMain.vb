@@ -28,6 +28,14 @@ Module modMain
         End Try
     End Sub
 
+    ''' <summary>Runs new SQL on RSSqlConn with its values as parameters, bound in order to its '?' marks.</summary>
+    Public Sub ExecuteSQL(ByVal strSQL As String, ByVal ParamArray Values() As Object)
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = RSSqlConn
+        cmd.CommandText = strSQL
+        cmd.Execute(, Values)
+    End Sub
+
     ''' <summary>
     ''' Runs once at start, while the splash shows: reads the language file in use, opens the database
     ''' named by the ConnectionString setting (creating it on first start) and registers the program.
