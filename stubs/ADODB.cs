@@ -19,6 +19,9 @@ namespace ADODB
     public class Connection
     {
         internal SqliteConnection Db;
+        // The table whose SET IDENTITY_INSERT is ON: like the server, the session then takes inserts into it
+        // only with an explicit value for its identity column.
+        private string identityInsert;
 
         public string ConnectionString { get; set; }
 
@@ -47,12 +50,19 @@ namespace ADODB
         {
             if (Db != null) Db.Close();
             Db = null;
+            identityInsert = null;
         }
 
         internal Recordset Run(string sql, object[] values)
         {
             if (Db == null) throw new InvalidOperationException("The connection is closed.");
             var rs = new Recordset();
+            foreach (Match m in Regex.Matches(sql, @"SET\s+IDENTITY_INSERT\s+(?:\[dbo\]\.)?\[?(\w+)\]?\s+(ON|OFF)", RegexOptions.IgnoreCase))
+                identityInsert = m.Groups[2].Value.ToUpperInvariant() == "ON" ? m.Groups[1].Value : null;
+            if (identityInsert != null)
+                foreach (Match m in Regex.Matches(sql, @"INSERT\s+INTO\s+(?:\[dbo\]\.)?\[?(\w+)\]?\s*\(([^)]*)\)", RegexOptions.IgnoreCase))
+                    if (string.Equals(m.Groups[1].Value, identityInsert, StringComparison.OrdinalIgnoreCase) && !Regex.IsMatch(m.Groups[2].Value, @"\b" + IdentityColumn(identityInsert) + @"\b", RegexOptions.IgnoreCase))
+                        throw new SqliteException("Explicit value must be specified for identity column in table '" + identityInsert + "' when IDENTITY_INSERT is set to ON.");
             string text = Translate(sql);
             if (text.Trim().Length == 0) return rs;
             using (var cmd = Db.CreateCommand())
@@ -63,6 +73,19 @@ namespace ADODB
                 using (var r = cmd.ExecuteReader()) rs.Load(r);
             }
             return rs;
+        }
+
+        /// <summary>The table's identity column: the one that Translate made its numbering key.</summary>
+        private string IdentityColumn(string table)
+        {
+            using (var cmd = Db.CreateCommand())
+            {
+                cmd.CommandText = "PRAGMA table_info([" + table + "])";
+                using (var r = cmd.ExecuteReader())
+                    while (r.Read())
+                        if (Convert.ToInt32(r["pk"]) > 0) return (string)r["name"];
+            }
+            return null;
         }
 
         /// <summary>

@@ -135,7 +135,8 @@ namespace aursc
                 // The URL handle is closed before the session handle that owns it.
                 rc = InternetCloseHandle(hInet);
                 rc = InternetCloseHandle(hInternetSession);
-                HttpGet_1000_bytes = Left;
+                // With no connection or an address that can't be opened there is no page: "".
+                HttpGet_1000_bytes = hInet != 0 ? Left : "";
                 return HttpGet_1000_bytes;
             }
         }

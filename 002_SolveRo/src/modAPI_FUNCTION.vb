@@ -9,11 +9,12 @@ Module modAPI_FUNCTION
     ''' with DefaultValue, and DefaultValue is returned.
     ''' </summary>
     Function My_GetSetting(ByVal Appname As String, ByVal Section As String, ByVal Key As String, Optional ByVal DefaultValue As Object = Nothing) As String
+        Dim reg2 As Microsoft.Win32.RegistryKey = Nothing
         Try
             ' OpenSubKey opens read-only and returns Nothing for a missing key. Either a
-            ' missing key or the SetValue below throws, so the Catch does the actual write
-            ' through CreateSubKey.
-            Dim reg2 As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Appname & "\" & Section)
+            ' missing key or the SetValue below throws, so the Catch closes the read-only
+            ' handle and does the actual write through CreateSubKey.
+            reg2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Appname & "\" & Section)
             Dim n As Object = reg2.GetValue(Key)
             If n IsNot Nothing Then
                 My_GetSetting = n.ToString
@@ -23,6 +24,7 @@ Module modAPI_FUNCTION
             End If
             reg2.Close()
         Catch exp As Exception
+            If reg2 IsNot Nothing Then reg2.Close()
             ' Errors raised here are not caught and reach the caller.
             Dim reg1 As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\" & Appname & "\" & Section)
             reg1.SetValue(Key, CStr(DefaultValue), Microsoft.Win32.RegistryValueKind.String)

@@ -1372,14 +1372,14 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        ' Must be OFF before the next table's IDENTITY_INSERT ON, because only one table per
-        ' session may have it on.
+        ' The lists below give no ids, so their tables keep IDENTITY_INSERT OFF and number the
+        ' rows themselves: with it ON, the server rejects an INSERT that names no identity value.
         sSql = "SET IDENTITY_INSERT [dbo].[tblMBlock_Keyword] OFF"
         RSSqlConn.Execute(sSql)
 
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMCardKeyword] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMCardKeyword] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
@@ -1413,7 +1413,7 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMGamblingKeyword] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMGamblingKeyword] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
@@ -1454,7 +1454,7 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMGame_Exe] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMGame_Exe] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
@@ -1553,7 +1553,7 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMInternetGame] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMInternetGame] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
@@ -1775,7 +1775,7 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMP2P_Application] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMP2P_Application] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
@@ -1844,7 +1844,7 @@ Partial Module modDataCollection
         RSSqlConn.Execute(sSql)
 
         sSql = ""
-        sSql = "SET IDENTITY_INSERT [dbo].[tblMPlayer_Exe] ON"
+        sSql = "SET IDENTITY_INSERT [dbo].[tblMPlayer_Exe] OFF"
         RSSqlConn.Execute(sSql)
 
         sSql = ""
