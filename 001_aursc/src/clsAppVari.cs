@@ -90,21 +90,11 @@ namespace aursc
         {
             get
             {
-                bool isConnected = false;
                 string lpszUrl = "http://www.google.com/";
 
                 // A nonzero return means the check succeeded. FLAG_ICC_FORCE_CONNECTION makes
                 // WinINet actually try to reach the URL instead of only looking at cached state.
-                if (InternetCheckConnection(ref lpszUrl, FLAG_ICC_FORCE_CONNECTION, 0) != 0)
-                {
-                    isConnected = true;
-                }   
-                else
-                {
-                    isConnected = false;
-                }
-                
-                return isConnected;
+                return InternetCheckConnection(ref lpszUrl, FLAG_ICC_FORCE_CONNECTION, 0) != 0;
             }
         }
 
@@ -113,11 +103,10 @@ namespace aursc
         {
             get 
             {
-                string HttpGet_1000_bytes = default(string);
                 // This is a 1000-character buffer of spaces that InternetReadFile writes into
                 // through VBByRefStr. Any part not filled keeps its spaces, so the returned string
                 // is padded rather than trimmed to lNumberOfBytesRead.
-                string Left = Strings.Space(1000);
+                string sBuffer = Strings.Space(1000);
                 string sAgent = "OpenInetURL";
                 string sProxyName = "";
                 string sProxyBypass = "";
@@ -131,13 +120,12 @@ namespace aursc
                 int lNumberOfBytesRead = 0;
                 // A single read of at most 1000 bytes is made, so longer pages are cut off. The
                 // return code is not checked.
-                short rc = InternetReadFile(hInet, ref Left, 1000, ref lNumberOfBytesRead);
+                InternetReadFile(hInet, ref sBuffer, 1000, ref lNumberOfBytesRead);
                 // The URL handle is closed before the session handle that owns it.
-                rc = InternetCloseHandle(hInet);
-                rc = InternetCloseHandle(hInternetSession);
+                InternetCloseHandle(hInet);
+                InternetCloseHandle(hInternetSession);
                 // With no connection or an address that can't be opened there is no page: "".
-                HttpGet_1000_bytes = hInet != 0 ? Left : "";
-                return HttpGet_1000_bytes;
+                return hInet != 0 ? sBuffer : "";
             }
         }
         
