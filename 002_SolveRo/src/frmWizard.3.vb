@@ -117,7 +117,7 @@ Partial Public Class frmWizard
 			dtMediaTimeBFrom.Value = TimeOnToday(.m_dMediaTimeBFrom)
 			dtMediaTimeBTo.Value = TimeOnToday(.m_dMediaTimeBTo)
 			rbAllowAllPics.Checked = .m_bAllowAllPicsFlag
-			rsBlockAllPics.Checked = .m_bBlockAllPicsFlag
+			rbBlockAllPics.Checked = .m_bBlockAllPicsFlag
 			rbAllowAllMovies.Checked = .m_bAllowAllMoviesflag
 			rbBlockAllMovies.Checked = .m_bBlockAllMoviesflag
 			chkEnablePopupBlocker.Checked = .m_bEnablePopupBlockerFlage
@@ -214,7 +214,7 @@ Partial Public Class frmWizard
 			.m_dMediaTimeBFrom = Date.MinValue.Add(dtMediaTimeBFrom.Value.TimeOfDay)
 			.m_dMediaTimeBTo = Date.MinValue.Add(dtMediaTimeBTo.Value.TimeOfDay)
 			.m_bAllowAllPicsFlag = rbAllowAllPics.Checked
-			.m_bBlockAllPicsFlag = rsBlockAllPics.Checked
+			.m_bBlockAllPicsFlag = rbBlockAllPics.Checked
 			.m_bAllowAllMoviesflag = rbAllowAllMovies.Checked
 			.m_bBlockAllMoviesflag = rbBlockAllMovies.Checked
 			.m_bEnablePopupBlockerFlage = chkEnablePopupBlocker.Checked
@@ -301,7 +301,7 @@ Partial Public Class frmWizard
 		ShowOnOff(lblAllowRemoteVal, chkBRemotWhite.Checked)
 		ShowOnOff(lblDynamicVal, chkEnableFilter.Checked)
 		ShowOnOff(lblPopupVal, chkEnablePopupBlocker.Checked)
-		ShowOnOff(lblImageBlockVal, rsBlockAllPics.Checked)
+		ShowOnOff(lblImageBlockVal, rbBlockAllPics.Checked)
 		ShowOnOff(lblMediaBlockingVal, rbBlockAllMovies.Checked)
 		ShowOnOff(lblGameBlockingVal, chkBlockGame.Checked)
 		ShowOnOff(lblGameVal, chkBInternetGame.Checked)

@@ -88,8 +88,8 @@ Partial Class frmWizard
         Me.ghBlockMediaSettings.Location = New System.Drawing.Point(199, 114)
         Me.ghBlockMediaSettings.Name = "ghBlockMediaSettings"
         Me.ghBlockMediaSettings.Panel.Controls.Add(Me.chkBlockBrowserPic)
-        Me.ghBlockMediaSettings.Panel.Controls.Add(Me.bgMediaChield1)
-        Me.ghBlockMediaSettings.Panel.Controls.Add(Me.bgMediaChield2)
+        Me.ghBlockMediaSettings.Panel.Controls.Add(Me.gbMediaChield1)
+        Me.ghBlockMediaSettings.Panel.Controls.Add(Me.gbMediaChield2)
         Me.ghBlockMediaSettings.Panel.Controls.Add(Me.lvMediaPlayerList)
         Me.ghBlockMediaSettings.Panel.Controls.Add(Me.cmdAddPlayer)
         Me.ghBlockMediaSettings.Panel.Controls.Add(Me.cmdRemovePlayer)
@@ -99,26 +99,26 @@ Partial Class frmWizard
         Me.chkBlockBrowserPic.Location = New System.Drawing.Point(10, 8)
         Me.chkBlockBrowserPic.Name = "chkBlockBrowserPic"
         Me.chkBlockBrowserPic.Text = "Block pictures in web browsers"
-        Me.bgMediaChield1.Controls.Add(Me.rbAllowAllPics)
-        Me.bgMediaChield1.Controls.Add(Me.rsBlockAllPics)
-        Me.bgMediaChield1.Location = New System.Drawing.Point(10, 32)
-        Me.bgMediaChield1.Name = "bgMediaChield1"
-        Me.bgMediaChield1.Size = New System.Drawing.Size(160, 78)
-        Me.bgMediaChield1.Text = "Pictures"
+        Me.gbMediaChield1.Controls.Add(Me.rbAllowAllPics)
+        Me.gbMediaChield1.Controls.Add(Me.rbBlockAllPics)
+        Me.gbMediaChield1.Location = New System.Drawing.Point(10, 32)
+        Me.gbMediaChield1.Name = "gbMediaChield1"
+        Me.gbMediaChield1.Size = New System.Drawing.Size(160, 78)
+        Me.gbMediaChield1.Text = "Pictures"
         Me.rbAllowAllPics.AutoSize = True
         Me.rbAllowAllPics.Location = New System.Drawing.Point(10, 22)
         Me.rbAllowAllPics.Name = "rbAllowAllPics"
         Me.rbAllowAllPics.Text = "Allow all pictures"
-        Me.rsBlockAllPics.AutoSize = True
-        Me.rsBlockAllPics.Location = New System.Drawing.Point(10, 46)
-        Me.rsBlockAllPics.Name = "rsBlockAllPics"
-        Me.rsBlockAllPics.Text = "Block all pictures"
-        Me.bgMediaChield2.Controls.Add(Me.Label17)
-        Me.bgMediaChield2.Controls.Add(Me.rbAllowAllMovies)
-        Me.bgMediaChield2.Controls.Add(Me.rbBlockAllMovies)
-        Me.bgMediaChield2.Location = New System.Drawing.Point(180, 32)
-        Me.bgMediaChield2.Name = "bgMediaChield2"
-        Me.bgMediaChield2.Size = New System.Drawing.Size(160, 78)
+        Me.rbBlockAllPics.AutoSize = True
+        Me.rbBlockAllPics.Location = New System.Drawing.Point(10, 46)
+        Me.rbBlockAllPics.Name = "rbBlockAllPics"
+        Me.rbBlockAllPics.Text = "Block all pictures"
+        Me.gbMediaChield2.Controls.Add(Me.Label17)
+        Me.gbMediaChield2.Controls.Add(Me.rbAllowAllMovies)
+        Me.gbMediaChield2.Controls.Add(Me.rbBlockAllMovies)
+        Me.gbMediaChield2.Location = New System.Drawing.Point(180, 32)
+        Me.gbMediaChield2.Name = "gbMediaChield2"
+        Me.gbMediaChield2.Size = New System.Drawing.Size(160, 78)
         Me.Label17.AutoSize = True
         Me.Label17.Location = New System.Drawing.Point(8, 0)
         Me.Label17.Name = "Label17"

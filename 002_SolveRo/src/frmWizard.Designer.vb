@@ -206,10 +206,10 @@ Partial Class frmWizard
     Friend WithEvents chkBAllWebBlock As System.Windows.Forms.CheckBox
     Friend WithEvents ghBlockMediaSettings As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents ghBlockMediaSettingsButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
-    Friend WithEvents bgMediaChield1 As System.Windows.Forms.GroupBox
-    Friend WithEvents rsBlockAllPics As System.Windows.Forms.RadioButton
+    Friend WithEvents gbMediaChield1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBlockAllPics As System.Windows.Forms.RadioButton
     Friend WithEvents rbAllowAllPics As System.Windows.Forms.RadioButton
-    Friend WithEvents bgMediaChield2 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbMediaChield2 As System.Windows.Forms.GroupBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents rbBlockAllMovies As System.Windows.Forms.RadioButton
     Friend WithEvents rbAllowAllMovies As System.Windows.Forms.RadioButton

@@ -38,10 +38,10 @@ Partial Public Class frmWizard
         Me.lvMediaPlayerList = New System.Windows.Forms.ListView
         Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader
         Me.chkBlockBrowserPic = New System.Windows.Forms.CheckBox
-        Me.bgMediaChield1 = New System.Windows.Forms.GroupBox
-        Me.rsBlockAllPics = New System.Windows.Forms.RadioButton
+        Me.gbMediaChield1 = New System.Windows.Forms.GroupBox
+        Me.rbBlockAllPics = New System.Windows.Forms.RadioButton
         Me.rbAllowAllPics = New System.Windows.Forms.RadioButton
-        Me.bgMediaChield2 = New System.Windows.Forms.GroupBox
+        Me.gbMediaChield2 = New System.Windows.Forms.GroupBox
         Me.Label17 = New System.Windows.Forms.Label
         Me.rbBlockAllMovies = New System.Windows.Forms.RadioButton
         Me.rbAllowAllMovies = New System.Windows.Forms.RadioButton
@@ -413,8 +413,8 @@ Partial Public Class frmWizard
         CType(Me.ghBlockMediaSettings.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ghBlockMediaSettings.Panel.SuspendLayout()
         Me.ghBlockMediaSettings.SuspendLayout()
-        Me.bgMediaChield1.SuspendLayout()
-        Me.bgMediaChield2.SuspendLayout()
+        Me.gbMediaChield1.SuspendLayout()
+        Me.gbMediaChield2.SuspendLayout()
         CType(Me.ghContentTimeSettings, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ghContentTimeSettings.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ghContentTimeSettings.Panel.SuspendLayout()
