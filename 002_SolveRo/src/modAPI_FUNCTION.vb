@@ -53,9 +53,9 @@ Module modAPI_FUNCTION
 #Region "StartMonitorOnStartUp"
     Public Sub SetStartp()
         On Error Resume Next
-        Const strAppFileName As String = vbNullChar
+        Const strNullTerminator As String = vbNullChar
         ' The autostart command runs the exe with the WinRun argument.
-        Dim strStartupValue As String = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe WinRun" & strAppFileName
+        Dim strStartupValue As String = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe WinRun" & strNullTerminator
         Dim strKey As String = "Software\Microsoft\Windows\CurrentVersion\Run"
         ' This is the machine-wide Run key, so the entry runs for every user and needs write
         ' access to HKLM.
