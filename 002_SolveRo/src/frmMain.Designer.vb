@@ -51,7 +51,7 @@ Partial Class frmMain
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.StopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.niSystemTry = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.niSystemTray = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.tmrSendReport_Alert = New System.Windows.Forms.Timer(Me.components)
         Me.tmrMain = New System.Windows.Forms.Timer(Me.components)
@@ -143,12 +143,12 @@ Partial Class frmMain
         Me.TurnOffWorksatationToolStripMenuItem.Text = "Turn Off Workstation"
         Me.StopToolStripMenuItem.Text = "Stop"
         '
-        'niSystemTry
+        'niSystemTray
         '
-        Me.niSystemTry.ContextMenuStrip = Me.CMenuWorkstation
-        Me.niSystemTry.Icon = System.Drawing.SystemIcons.Application
-        Me.niSystemTry.Text = "Server"
-        Me.niSystemTry.Visible = True
+        Me.niSystemTray.ContextMenuStrip = Me.CMenuWorkstation
+        Me.niSystemTray.Icon = System.Drawing.SystemIcons.Application
+        Me.niSystemTray.Text = "Server"
+        Me.niSystemTray.Visible = True
         '
         'ImageList1
         '
@@ -252,7 +252,7 @@ Partial Class frmMain
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RegestraionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents niSystemTry As System.Windows.Forms.NotifyIcon
+    Friend WithEvents niSystemTray As System.Windows.Forms.NotifyIcon
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents CMenuWorkstation As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ShowReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

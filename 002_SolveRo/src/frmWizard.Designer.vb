@@ -396,5 +396,5 @@ Partial Class frmWizard
     Friend WithEvents cmdPreview As System.Windows.Forms.Button
 
     Public FNO As Integer
-    Public LastViewFameName As String
+    Public LastViewFrameName As String
 End Class

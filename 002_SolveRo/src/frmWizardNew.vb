@@ -97,7 +97,7 @@ Partial Public Class frmWizardNew
     ''' throws NullReferenceException. VB's = and &amp; operators treat Nothing as an empty string,
     ''' so those forms do not throw.
     ''' </summary>
-    Public LastViewFameName As String
+    Public LastViewFrameName As String
 #Region "FOR MODULSE ADMISSION"
 
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public Class frmWizardNew
             gb.Visible = False
         Next
         Frames(FNO - 1).Visible = True
-        LastViewFameName = Frames(FNO - 1).Name
+        LastViewFrameName = Frames(FNO - 1).Name
         cmdBack.Enabled = (FNO > 1)
         cbGroupName.Enabled = (FNO = 1)
         If FNO = Frames.Length Then cmdNext.Text = "Finish" Else cmdNext.Text = "Next"

@@ -16,19 +16,19 @@ Public Class WizardNewTests
         f.Show()
         Try
             Assert.Equal(1, f.FNO)
-            Assert.Equal("gbGroupSelection", f.LastViewFameName)
+            Assert.Equal("gbGroupSelection", f.LastViewFrameName)
             Assert.False(f.cmdBack.Enabled)
             Dim shown As New List(Of String)
             For i = 2 To 9
                 f.cmdNext.PerformClick()
                 Assert.Equal(i, f.FNO)
-                shown.Add(f.LastViewFameName)
-                Assert.Equal(f.LastViewFameName, f.Controls.OfType(Of GroupBox)().Single(Function(g) g.Visible).Name)
+                shown.Add(f.LastViewFrameName)
+                Assert.Equal(f.LastViewFrameName, f.Controls.OfType(Of GroupBox)().Single(Function(g) g.Visible).Name)
             Next
             Assert.Equal({"gbIMBrowser", "gbBlockSettings", "gbWebsiteList", "gbPrivacyWatchWeb", "gbTimeManagement", "gbMonitoring", "gbAUP", "gbGroupSelection"}, shown)
             f.cmdBack.PerformClick()
             Assert.Equal(8, f.FNO)
-            Assert.Equal("gbAUP", f.LastViewFameName)
+            Assert.Equal("gbAUP", f.LastViewFrameName)
             Assert.True(f.gbAUP.Visible)
         Finally
             f.Close()
