@@ -11,7 +11,7 @@ Public Class CompName
 
         ' Function to get User Name 
         Public Function UserName() As String
-            Return Environment.UserName.ToString()
+            Return Environment.UserName
         End Function
 
     End Class

@@ -251,16 +251,15 @@ Public Class clsSettings
         m_bSetAUPFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "SetAUP", True)
         m_bAUPStratupFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "AUPStratup", True)
         m_bAUPBroOpenFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "AUPBroOpen", False)
-        ' Key "AUPMessage " carries a trailing space, matched in SAVE_SETTING. ToString makes the
-        ' result a String for the field.
-        m_strAUPMessage = My_GetSetting(APP_KEY, CStr(DepartmentID), "AUPMessage ", "").ToString
+        ' Key "AUPMessage " carries a trailing space, matched in SAVE_SETTING.
+        m_strAUPMessage = My_GetSetting(APP_KEY, CStr(DepartmentID), "AUPMessage ", "")
         m_bEnableScreenShotFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "ScreenSpyFlag", True)
         m_nScreenCaptureTime = My_GetSetting(APP_KEY, CStr(DepartmentID), "ScreenSpyTime", 1)
         m_bScreenSFullFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "ScreenSFullW", True)
         m_bScreenSpyActiveWFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "ScreenSpyActiveW", True)
         m_nDeleteScreenDay = My_GetSetting(APP_KEY, CStr(DepartmentID), "DeleteScreenDay", 3)
         ' An empty default means a department never saved has no parent message.
-        m_strParentMessage = My_GetSetting(APP_KEY, CStr(DepartmentID), "ParentMessage", "").ToString
+        m_strParentMessage = My_GetSetting(APP_KEY, CStr(DepartmentID), "ParentMessage", "")
         m_bPlayWebPageBlockFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "PWebBlock", False)
         m_bPlayProgramBlockFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "PProgramBlock", False)
         m_bPlayChatBlockFlage = My_GetSetting(APP_KEY, CStr(DepartmentID), "PChatBlock", False)
